@@ -110,7 +110,7 @@ Public Class functions
     End Function
     Public Function Template03(ByVal img1 As Image, ByVal img2 As Image, ByVal img3 As Image) As Image
         Dim img(2) As Bitmap
-        Dim end_img As New Bitmap(900, 800)
+        Dim end_img As New Bitmap(1000, 800)
         Dim f As Graphics
         img(0) = resizeImg(New Bitmap(img1), 400, 800)
         img(1) = resizeImg(New Bitmap(img2), 300, 800)

@@ -331,7 +331,7 @@ Partial Public Class myribbon
                 Case "Frame 24"
                     bmp.FramedIt(My.Resources._24, Image.FromFile(opn.FileName))
                 Case "Frame 25"
-                    bmp.FramedIt(My.Resources._2, Image.FromFile(opn.FileName))
+                    bmp.FramedIt(My.Resources._25, Image.FromFile(opn.FileName))
             End Select
         End If
 

@@ -1,7 +1,8 @@
 ' Stand-in for Google's translate page (/translate_t) and search page (/cse), which can't be had
 ' here. It listens on 127.0.0.1 on the port given as its first argument; http_proxy points the
 ' add-in's fixed www.google.com URLs at it. The "translation" is the received text, HTML-encoded and
-' marked with the target language code from langpair: a plain stand-in, no word lists.
+' marked with the target language code from langpair: a plain stand-in, no word lists. With no text
+' there is nothing to translate, and the page has no short_text element.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -38,9 +39,10 @@ Public Class StandInServer
             ToDictionary(Function(p) p(0), Function(p) Uri.UnescapeDataString(p(1).Replace("+", " ")))
         Dim status As String = "200 OK"
         Dim body As String
-        If url.AbsolutePath = "/translate_t" AndAlso query.ContainsKey("text") Then
+        If url.AbsolutePath = "/translate_t" Then
+            Dim text As String = If(query.ContainsKey("text"), query("text"), "")
             Dim language As String = If(query.ContainsKey("langpair"), query("langpair").Split("|"c).Last(), "")
-            body = "<div id=""result""><span class=""short_text"">[" & WebUtility.HtmlEncode(language) & "] " & WebUtility.HtmlEncode(query("text")) & "</span></div>"
+            body = "<div id=""result"">" & If(text = "", "", "<span class=""short_text"">[" & WebUtility.HtmlEncode(language) & "] " & WebUtility.HtmlEncode(text) & "</span>") & "</div>"
         ElseIf url.AbsolutePath = "/cse" AndAlso query.ContainsKey("q") Then
             body = "<h1>Search</h1><p>Results for: <b>" & WebUtility.HtmlEncode(query("q")) & "</b></p>"
         Else

@@ -59,10 +59,10 @@ Namespace WordHost
             ElseIf TypeOf item Is RibbonCheckBox Then
                 Dim check As RibbonCheckBox = item
                 Dim shownCheck As New CheckBox With {.Text = item.Label, .Checked = check.Checked, .AutoSize = True}
-                AddHandler shownCheck.Click, Sub()
-                                                 check.Checked = shownCheck.Checked
-                                                 check.OnClick()
-                                             End Sub
+                AddHandler shownCheck.CheckedChanged, Sub()
+                                                          check.Checked = shownCheck.Checked
+                                                          check.OnClick()
+                                                      End Sub
                 shown = shownCheck
             ElseIf TypeOf item Is RibbonGallery Then
                 Dim gallery As RibbonGallery = item

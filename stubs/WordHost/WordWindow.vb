@@ -75,15 +75,17 @@ Namespace WordHost
                                                           list.SelectedIndex = -1
                                                       End Sub
                 shown = list
-            ElseIf TypeOf item Is RibbonComboBox Then
-                Dim combo As RibbonComboBox = item
-                Dim list As New ComboBox With {.Text = combo.Text, .Width = 130}
-                list.Items.AddRange(combo.Items.Select(Function(i) i.Label).ToArray())
-                AddHandler list.TextChanged, Sub() combo.Text = list.Text
-                shown = list
             ElseIf TypeOf item Is RibbonEditBox Then
+                ' A combo box is an edit box that also lists its items' labels.
                 Dim edit As RibbonEditBox = item
-                Dim box As New TextBox With {.Text = edit.Text, .Width = 130}
+                Dim box As Control = New TextBox
+                If TypeOf item Is RibbonComboBox Then
+                    Dim list As New ComboBox
+                    list.Items.AddRange(DirectCast(item, RibbonComboBox).Items.Select(Function(i) i.Label).ToArray())
+                    box = list
+                End If
+                box.Width = 130
+                box.Text = edit.Text
                 AddHandler box.TextChanged, Sub() edit.Text = box.Text
                 shown = box
             ElseIf TypeOf item Is RibbonButton Then

@@ -53,6 +53,9 @@ Public Class functions
         gp.AddArc(0, 0 + RoundedImage.Height - CornerRadius, CornerRadius,
     CornerRadius, 90, 90)
         g.FillPath(brush, gp)
+        gp.Dispose()
+        brush.Dispose()
+        g.Dispose()
         Return RoundedImage
     End Function
     Public Function AppendBorder(ByVal original As Image, ByVal borderWidth As Integer) As Image
@@ -69,6 +72,7 @@ Public Class functions
         ' bitmap.
         g.DrawRectangle(borderPen, 0, 0, newSize.Width, newSize.Height)
         g.Dispose()
+        borderPen.Dispose()
         Return bitmap
     End Function
     'Autre fonction
@@ -512,6 +516,7 @@ Public Class functions
                 ' ends in the message box below and nothing is inserted.
                 Dim g As Graphics = Graphics.FromImage(frame)
                 g.DrawImage(w, 0, 0, img.Width, img.Height)
+                g.Dispose()
 
             End Using
             frame.Save(tmp, System.Drawing.Imaging.ImageFormat.Png)

@@ -257,6 +257,7 @@ Partial Public Class myribbon
             ' This is reached only after a Case has assigned newimg. Every gallery item needs a
             ' matching Case here.
             newimg.Save(path, System.Drawing.Imaging.ImageFormat.Png)
+            newimg.Dispose()
             ' AddPicture places the collage at the current selection. By default it is embedded
             ' rather than linked, so deleting the temp file afterward leaves the picture in the
             ' document.
@@ -266,7 +267,8 @@ Partial Public Class myribbon
     End Sub
 
     Private Sub frames_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles frames.Click
-        On Error Resume Next
+        ' A file that can't be loaded as a picture ends in a message box, and nothing is inserted.
+        On Error GoTo failed
         With opn
             .Filter = "Images (*.BMP;*.JPG;*.JPEG;*.PNG)|*.BMP;*.JPG;*.JPEG;*.PNG"
             ' Multiselect is turned off again here because the collage handler leaves it on in the
@@ -334,7 +336,9 @@ Partial Public Class myribbon
                     bmp.FramedIt(My.Resources._25, Image.FromFile(opn.FileName))
             End Select
         End If
-
+        Exit Sub
+failed:
+        MsgBox(Err.Description)
 
     End Sub
 

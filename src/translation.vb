@@ -8,6 +8,10 @@ Public Class translation
     ''' </summary>
     Sub TranslateIt()
         mypic.Visible = True
+        ' The picture is painted now, before the fetch holds the UI thread.
+        mypic.Refresh()
+        ' The old result is cleared, so a failed fetch or a page without a translation leaves none.
+        resultTxt.Text = ""
         ' No default case: an item outside this list leaves languagePair as set by the previous
         ' call, or Nothing on the first.
         Select Case langCombo.SelectedItem
@@ -57,13 +61,18 @@ Public Class translation
         ' The text is escaped so spaces, ampersands and non-ASCII characters stay inside the text
         ' parameter.
         Dim url As String = String.Format("http://www.google.com/translate_t?hl=en&ie=UTF8&text={0}&langpair={1}", Uri.EscapeDataString(text), languagePair) ' Translate web page url
-        doc = web.Load(url)
-        Dim node As HtmlNode
-        ' Each match overwrites resultTxt, so only the last matching node is shown.
-        For Each node In doc.DocumentNode.SelectNodes(htmlFind)
-            ' InnerText keeps HTML entities, so the apostrophe entity is replaced by hand.
-            resultTxt.Text = node.InnerText.Replace("&#39;", "'")
-        Next
+        Try
+            doc = web.Load(url)
+            Dim node As HtmlNode
+            ' Each match overwrites resultTxt, so only the last matching node is shown. SelectNodes
+            ' gives Nothing when no node matches.
+            For Each node In If(doc.DocumentNode.SelectNodes(htmlFind), Enumerable.Empty(Of HtmlNode)())
+                ' InnerText keeps HTML entities, so they are decoded.
+                resultTxt.Text = HtmlEntity.DeEntitize(node.InnerText)
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         mypic.Visible = False
 
     End Sub

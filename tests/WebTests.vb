@@ -36,10 +36,10 @@ Public Class WebTests
     <Fact>
     Public Sub TranslateTypedText_ShowsATranslationPaneWithTheTextLanguageAndTranslation()
         Using word = StartWord()
-            Dim pane As translation = Translate(word, "French", "It's late")
-            Assert.Equal("It's late", pane.transTxt.Text)
+            Dim pane As translation = Translate(word, "French", "It's ""late"" & <dark>")
+            Assert.Equal("It's ""late"" & <dark>", pane.transTxt.Text)
             Assert.Equal("French", pane.langCombo.Text)
-            Assert.Equal("[fr] It's late", pane.resultTxt.Text)
+            Assert.Equal("[fr] It's ""late"" & <dark>", pane.resultTxt.Text)
             Assert.Equal(285, pane.Parent.Width)
             Assert.Equal("Translation", pane.Parent.Controls.OfType(Of Label)().Single().Text)
         End Using
@@ -93,10 +93,30 @@ Public Class WebTests
     End Sub
 
     <Fact>
-    Public Sub PageWithoutShortText_LeavesTheResultEmpty()
+    Public Sub PageWithoutShortTextOrFailedFetch_ClearsTheOldResultAndHidesThePicture()
         Using word = StartWord()
-            Dim pane As translation = Translate(word, "French", "")
+            Dim pane As translation = Translate(word, "French", "hello")
+            pane.transTxt.Text = ""
+            pane.TransBtn.PerformClick()
             Assert.Equal("", pane.resultTxt.Text)
+            Assert.False(pane.mypic.Visible)
+            pane.transTxt.Text = "hello"
+            pane.TransBtn.PerformClick()
+            ' A proxy port that nothing listens on: the fetch fails.
+            Dim closed As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            closed.Start()
+            closed.Stop()
+            Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(closed.LocalEndpoint, Net.IPEndPoint).Port)
+            Try
+                Dim message = NextMessage()
+                pane.TransBtn.PerformClick()
+                Assert.NotEmpty(message())
+                Assert.Equal("", pane.resultTxt.Text)
+                Assert.False(pane.mypic.Visible)
+            Finally
+                Net.WebRequest.DefaultWebProxy = proxy
+            End Try
         End Using
     End Sub
 End Class

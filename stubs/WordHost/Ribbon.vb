@@ -5,14 +5,12 @@ Imports System.ComponentModel
 
 Namespace Microsoft.Office.Core
     Public Enum RibbonControlSize
-        RibbonControlSizeRegular
         RibbonControlSizeLarge
     End Enum
 End Namespace
 
 Namespace Microsoft.Office.Tools.Ribbon
     Public Enum RibbonControlIdType
-        Custom
         Office
     End Enum
 

@@ -501,9 +501,6 @@ Public Class functions
         Try
             ' The file name is fixed, so each call overwrites the same temporary file.
             Dim tmp = My.Computer.FileSystem.SpecialDirectories.Temp & "\nkkinf.png"
-            ' frame points to the same object as img, so the frame is drawn onto the caller's
-            ' picture itself.
-            Dim frame = img
             ' The frame is stretched to the exact size of the picture, so the two line up pixel
             ' for pixel.
             Using x As Bitmap = New Bitmap(framesource, img.Width, img.Height)
@@ -511,15 +508,15 @@ Public Class functions
                 ' This makes the frame's background colour see-through, so the picture shows
                 ' through the middle of the frame.
                 x.MakeTransparent()
-                Dim w As Image = x
-                ' Graphics.FromImage throws for a picture in an indexed pixel format. That error
-                ' ends in the message box below and nothing is inserted.
-                Dim g As Graphics = Graphics.FromImage(frame)
-                g.DrawImage(w, 0, 0, img.Width, img.Height)
+                ' The frame is drawn onto the caller's picture itself. Graphics.FromImage throws
+                ' for a picture in an indexed pixel format. That error ends in the message box
+                ' below and nothing is inserted.
+                Dim g As Graphics = Graphics.FromImage(img)
+                g.DrawImage(x, 0, 0, img.Width, img.Height)
                 g.Dispose()
 
             End Using
-            frame.Save(tmp, System.Drawing.Imaging.ImageFormat.Png)
+            img.Save(tmp, System.Drawing.Imaging.ImageFormat.Png)
             ' The picture is inserted at the current selection in the active document.
             Globals.ThisAddIn.Application.Selection.InlineShapes.AddPicture(tmp)
             ' The file is deleted only after AddPicture has read it. If saving or inserting

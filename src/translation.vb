@@ -55,7 +55,7 @@ Public Class translation
                 languagePair = ".|fa"
         End Select
         Dim web As New HtmlWeb()
-        Dim doc As New HtmlDocument()
+        Dim doc As HtmlDocument
         Dim text = transTxt.Text
         Dim htmlFind As String = "//*[@class='short_text']" ' xpath Node name
         ' The text is escaped so spaces, ampersands and non-ASCII characters stay inside the text

@@ -282,8 +282,7 @@ Partial Public Class myribbon
             Select Case frames.SelectedItem.ToString
                 Case "Frame 01"
                     ' The frame image comes from the project resources, and the user's picture is
-                    ' loaded from the chosen file. The value returned by FramedIt is not used
-                    ' here.
+                    ' loaded from the chosen file. FramedIt inserts the framed picture itself.
                     bmp.FramedIt(My.Resources._1, Image.FromFile(opn.FileName))
 
                 Case "Frame 02"

@@ -1,9 +1,9 @@
 Partial Public Class myribbon
     ''' <summary>
-    ''' opn and bmp are shared by the collage and frame handlers. The dialog keeps its last
+    ''' opn and effects are shared by the collage and frame handlers. The dialog keeps its last
     ''' settings, so each handler sets Filter, Multiselect and Title itself before showing it.
     ''' </summary>
-    Dim bmp As New functions
+    Dim effects As New functions
     Dim opn As New OpenFileDialog
     Private Sub btnsearch_Click(ByVal sender As System.Object, ByVal e As Microsoft.Office.Tools.Ribbon.RibbonControlEventArgs) Handles btnsearch.Click
         ' With On Error Resume Next, a failing line is skipped and the handler carries on, so a
@@ -108,63 +108,63 @@ Partial Public Class myribbon
                         ' IIf evaluates both of its value arguments, so the plain collage and the
                         ' rounded one are both built and each file is opened twice. Only the one
                         ' chosen by roundcheck is kept.
-                        newimg = IIf(roundcheck.Checked, bmp.Template01(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 150)), bmp.Template01(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1))))
+                        newimg = IIf(roundcheck.Checked, effects.Template01(effects.RoundCorners(Image.FromFile(.FileNames(0)), 150), effects.RoundCorners(Image.FromFile(.FileNames(1)), 150)), effects.Template01(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1))))
 
                     Case "Template 02"
                         If .FileNames.Count < 2 Then
                             MsgBox("You should select 2 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template02(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 150)), bmp.Template02(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1))))
+                        newimg = IIf(roundcheck.Checked, effects.Template02(effects.RoundCorners(Image.FromFile(.FileNames(0)), 150), effects.RoundCorners(Image.FromFile(.FileNames(1)), 150)), effects.Template02(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1))))
 
                     Case "Template 03"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template03(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 150)), bmp.Template03(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template03(effects.RoundCorners(Image.FromFile(.FileNames(0)), 150), effects.RoundCorners(Image.FromFile(.FileNames(1)), 150), effects.RoundCorners(Image.FromFile(.FileNames(2)), 150)), effects.Template03(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 04"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template04(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 150), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 150)), bmp.Template04(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template04(effects.RoundCorners(Image.FromFile(.FileNames(0)), 150), effects.RoundCorners(Image.FromFile(.FileNames(1)), 150), effects.RoundCorners(Image.FromFile(.FileNames(2)), 150)), effects.Template04(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 05"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template05(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50)), bmp.Template05(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template05(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50)), effects.Template05(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 06"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template06(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50)), bmp.Template06(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template06(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50)), effects.Template06(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 07"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template07(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50)), bmp.Template07(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template07(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50)), effects.Template07(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 08"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template08(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50)), bmp.Template08(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template08(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50)), effects.Template08(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 09"
                         If .FileNames.Count < 3 Then
                             MsgBox("You should select 3 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template09(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50)), bmp.Template09(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
+                        newimg = IIf(roundcheck.Checked, effects.Template09(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50)), effects.Template09(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2))))
 
                     Case "Template 10"
                         ' Templates 10 to 21 all take exactly the first four selected files.
@@ -172,84 +172,84 @@ Partial Public Class myribbon
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template10(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template10(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template10(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template10(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 11"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template11(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template11(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template11(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template11(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 12"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template12(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template12(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template12(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template12(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 13"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template13(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template13(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template13(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template13(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 14"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template14(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template14(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template14(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template14(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 15"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template15(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template15(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template15(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template15(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 16"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template16(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template16(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template16(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template16(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 17"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template17(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template17(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template17(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template17(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 18"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template18(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template18(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template18(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template18(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 19"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template19(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template19(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template19(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template19(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 20"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template20(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template20(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template20(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template20(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                     Case "Template 21"
                         If .FileNames.Count < 4 Then
                             MsgBox("You should select 4 images at least")
                             Exit Sub
                         End If
-                        newimg = IIf(roundcheck.Checked, bmp.Template21(bmp.RoundCorners(Image.FromFile(.FileNames(0)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(1)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(2)), 50), bmp.RoundCorners(Image.FromFile(.FileNames(3)), 50)), bmp.Template21(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
+                        newimg = IIf(roundcheck.Checked, effects.Template21(effects.RoundCorners(Image.FromFile(.FileNames(0)), 50), effects.RoundCorners(Image.FromFile(.FileNames(1)), 50), effects.RoundCorners(Image.FromFile(.FileNames(2)), 50), effects.RoundCorners(Image.FromFile(.FileNames(3)), 50)), effects.Template21(Image.FromFile(.FileNames(0)), Image.FromFile(.FileNames(1)), Image.FromFile(.FileNames(2)), Image.FromFile(.FileNames(3))))
 
                 End Select
             Else : Exit Sub
@@ -283,56 +283,56 @@ Partial Public Class myribbon
                 Case "Frame 01"
                     ' The frame image comes from the project resources, and the user's picture is
                     ' loaded from the chosen file. FramedIt inserts the framed picture itself.
-                    bmp.FramedIt(My.Resources._1, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._1, Image.FromFile(opn.FileName))
 
                 Case "Frame 02"
-                    bmp.FramedIt(My.Resources._2, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._2, Image.FromFile(opn.FileName))
                 Case "Frame 03"
-                    bmp.FramedIt(My.Resources._3, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._3, Image.FromFile(opn.FileName))
                 Case "Frame 04"
-                    bmp.FramedIt(My.Resources._4, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._4, Image.FromFile(opn.FileName))
                 Case "Frame 05"
-                    bmp.FramedIt(My.Resources._5, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._5, Image.FromFile(opn.FileName))
                 Case "Frame 06"
-                    bmp.FramedIt(My.Resources._6, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._6, Image.FromFile(opn.FileName))
                 Case "Frame 07"
-                    bmp.FramedIt(My.Resources._7, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._7, Image.FromFile(opn.FileName))
                 Case "Frame 08"
-                    bmp.FramedIt(My.Resources._8, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._8, Image.FromFile(opn.FileName))
                 Case "Frame 09"
-                    bmp.FramedIt(My.Resources._9, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._9, Image.FromFile(opn.FileName))
                 Case "Frame 10"
-                    bmp.FramedIt(My.Resources._10, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._10, Image.FromFile(opn.FileName))
                 Case "Frame 11"
-                    bmp.FramedIt(My.Resources._11, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._11, Image.FromFile(opn.FileName))
                 Case "Frame 12"
-                    bmp.FramedIt(My.Resources._12, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._12, Image.FromFile(opn.FileName))
                 Case "Frame 13"
-                    bmp.FramedIt(My.Resources._13, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._13, Image.FromFile(opn.FileName))
                 Case "Frame 14"
-                    bmp.FramedIt(My.Resources._14, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._14, Image.FromFile(opn.FileName))
                 Case "Frame 15"
-                    bmp.FramedIt(My.Resources._15, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._15, Image.FromFile(opn.FileName))
                 Case "Frame 16"
-                    bmp.FramedIt(My.Resources._16, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._16, Image.FromFile(opn.FileName))
                 Case "Frame 17"
-                    bmp.FramedIt(My.Resources._17, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._17, Image.FromFile(opn.FileName))
                 Case "Frame 18"
-                    bmp.FramedIt(My.Resources._18, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._18, Image.FromFile(opn.FileName))
                 Case "Frame 19"
-                    bmp.FramedIt(My.Resources._19, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._19, Image.FromFile(opn.FileName))
                 Case "Frame 20"
-                    bmp.FramedIt(My.Resources._20, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._20, Image.FromFile(opn.FileName))
                 Case "Frame 21"
-                    bmp.FramedIt(My.Resources._21, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._21, Image.FromFile(opn.FileName))
                 Case "Frame 22"
-                    bmp.FramedIt(My.Resources._22, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._22, Image.FromFile(opn.FileName))
                 Case "Frame 23"
-                    bmp.FramedIt(My.Resources._23, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._23, Image.FromFile(opn.FileName))
                 Case "Frame 24"
-                    bmp.FramedIt(My.Resources._24, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._24, Image.FromFile(opn.FileName))
                 Case "Frame 25"
-                    bmp.FramedIt(My.Resources._25, Image.FromFile(opn.FileName))
+                    effects.FramedIt(My.Resources._25, Image.FromFile(opn.FileName))
             End Select
         End If
         Exit Sub
